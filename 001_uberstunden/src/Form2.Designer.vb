@@ -385,9 +385,7 @@ Partial Class Form2
         Me.EMonthCalendar.BackColor = System.Drawing.SystemColors.Control
         Me.EMonthCalendar.CalendarDimensions = New System.Drawing.Size(3, 1)
         Me.EMonthCalendar.Location = New System.Drawing.Point(18, 197)
-        Me.EMonthCalendar.MaxDate = New Date(2012, 1, 1, 0, 0, 0, 0)
         Me.EMonthCalendar.MaxSelectionCount = 1
-        Me.EMonthCalendar.MinDate = New Date(2010, 12, 23, 0, 0, 0, 0)
         Me.EMonthCalendar.Name = "EMonthCalendar"
         Me.EMonthCalendar.ShowToday = False
         Me.EMonthCalendar.ShowTodayCircle = False

@@ -1,5 +1,5 @@
 Imports System.Globalization
-Imports System.Windows.Forms.MonthCalendar
+Imports HitArea = System.Windows.Forms.MonthCalendar.HitArea
 
 Public Class Form2
 

@@ -409,6 +409,7 @@ Partial Class Stunden
         '
         'ÜberstundenDataGridView
         '
+        Me.ÜberstundenDataGridView.AllowUserToAddRows = False
         Me.ÜberstundenDataGridView.AllowUserToResizeRows = False
         Me.ÜberstundenDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _

@@ -95,6 +95,362 @@ Namespace My
                 Me("Formposition1") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property update() As Boolean
+            Get
+                Return CType(Me("update"),Boolean)
+            End Get
+            Set
+                Me("update") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property mofr() As String
+            Get
+                Return CType(Me("mofr"),String)
+            End Get
+            Set
+                Me("mofr") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property diefr() As String
+            Get
+                Return CType(Me("diefr"),String)
+            End Get
+            Set
+                Me("diefr") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property mifr() As String
+            Get
+                Return CType(Me("mifr"),String)
+            End Get
+            Set
+                Me("mifr") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property dofr() As String
+            Get
+                Return CType(Me("dofr"),String)
+            End Get
+            Set
+                Me("dofr") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property frfr() As String
+            Get
+                Return CType(Me("frfr"),String)
+            End Get
+            Set
+                Me("frfr") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property safr() As String
+            Get
+                Return CType(Me("safr"),String)
+            End Get
+            Set
+                Me("safr") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property sofr() As String
+            Get
+                Return CType(Me("sofr"),String)
+            End Get
+            Set
+                Me("sofr") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property mosp() As String
+            Get
+                Return CType(Me("mosp"),String)
+            End Get
+            Set
+                Me("mosp") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property diesp() As String
+            Get
+                Return CType(Me("diesp"),String)
+            End Get
+            Set
+                Me("diesp") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property misp() As String
+            Get
+                Return CType(Me("misp"),String)
+            End Get
+            Set
+                Me("misp") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property dosp() As String
+            Get
+                Return CType(Me("dosp"),String)
+            End Get
+            Set
+                Me("dosp") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property frsp() As String
+            Get
+                Return CType(Me("frsp"),String)
+            End Get
+            Set
+                Me("frsp") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property sasp() As String
+            Get
+                Return CType(Me("sasp"),String)
+            End Get
+            Set
+                Me("sasp") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property sosp() As String
+            Get
+                Return CType(Me("sosp"),String)
+            End Get
+            Set
+                Me("sosp") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property mopa() As String
+            Get
+                Return CType(Me("mopa"),String)
+            End Get
+            Set
+                Me("mopa") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property diepa() As String
+            Get
+                Return CType(Me("diepa"),String)
+            End Get
+            Set
+                Me("diepa") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property mipa() As String
+            Get
+                Return CType(Me("mipa"),String)
+            End Get
+            Set
+                Me("mipa") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property dopa() As String
+            Get
+                Return CType(Me("dopa"),String)
+            End Get
+            Set
+                Me("dopa") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property frpa() As String
+            Get
+                Return CType(Me("frpa"),String)
+            End Get
+            Set
+                Me("frpa") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property sapa() As String
+            Get
+                Return CType(Me("sapa"),String)
+            End Get
+            Set
+                Me("sapa") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property sopa() As String
+            Get
+                Return CType(Me("sopa"),String)
+            End Get
+            Set
+                Me("sopa") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1000")>  _
+        Public Property Stdlohn() As Integer
+            Get
+                Return CType(Me("Stdlohn"),Integer)
+            End Get
+            Set
+                Me("Stdlohn") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property üStdlohn() As Integer
+            Get
+                Return CType(Me("üStdlohn"),Integer)
+            End Get
+            Set
+                Me("üStdlohn") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property Radio12() As Boolean
+            Get
+                Return CType(Me("Radio12"),Boolean)
+            End Get
+            Set
+                Me("Radio12") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Formsize() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("Formsize"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("Formsize") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FormPosition() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("FormPosition"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("FormPosition") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("449, 257")>  _
+        Public Property FormsizeNot() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("FormsizeNot"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("FormsizeNot") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("100, 100")>  _
+        Public Property FormPositionNot() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("FormPositionNot"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("FormPositionNot") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|\MyDatabase.sdf")>  _
+        Public ReadOnly Property meineBank() As String
+            Get
+                Return CType(Me("meineBank"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
@@ -106,9 +462,9 @@ Namespace My
     Friend Module MySettingsProperty
         
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-        Friend ReadOnly Property Settings() As Global.My.MySettings
+        Friend ReadOnly Property Settings() As Global.uberstunden.My.MySettings
             Get
-                Return Global.My.MySettings.Default
+                Return Global.uberstunden.My.MySettings.Default
             End Get
         End Property
     End Module

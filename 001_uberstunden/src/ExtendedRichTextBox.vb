@@ -1,0 +1,4 @@
+'RichTextBox des Notizen-Fensters
+Public Class ExtendedRichTextBox
+    Inherits RichTextBox
+End Class

@@ -147,7 +147,10 @@ Module Module1
             ' April.
             Tag = D + E - 9
             Mon = 4
-        ElseIf Tag = 26 And Mon = 4 Then
+        End If
+        ' Gauss's two exceptions, checked after the change to April: 26 April becomes 19 April
+        ' (2076), and 25 April with D = 28, E = 6 and A > 10 becomes 18 April (2049).
+        If Tag = 26 And Mon = 4 Then
             Tag = 19
         ElseIf Tag = 25 And Mon = 4 And D = 28 And E = 6 And A > 10 Then
             Tag = 18

@@ -10,6 +10,7 @@ Partial Public Class Stunden
         oFrm1 = Me      'für DataGridView_ExportTXT im Module1
         MenuStrip1.Font = Me.Font       'sonst reicht das Menü unter Mono über die Monatsauswahl
         If Not My.Settings.Formsize1.IsEmpty Then
+            Me.StartPosition = FormStartPosition.Manual
             Me.Size = My.Settings.Formsize1
             Me.Location = My.Settings.Formposition1
         End If
@@ -21,6 +22,13 @@ Partial Public Class Stunden
     End Sub
 
     '---------------------------------Tabelle und Summen---------------------------------
+
+    'Eine mit AddNew angefügte Zeile wird die aktuelle (Mono rückt die Position sonst nicht nach)
+    Private Sub ÜberstundenBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ÜberstundenBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(ÜberstundenBindingSource(e.NewIndex), DataRowView).IsNew Then
+            ÜberstundenBindingSource.Position = e.NewIndex
+        End If
+    End Sub
 
     'Alle Zeilen laden und die Summen der ganzen Tabelle anzeigen
     Friend Sub allakt()
@@ -69,8 +77,13 @@ Partial Public Class Stunden
     'Tabelle in die Datenbank speichern
     Friend Sub Tabspeichern()
         Me.Validate()
+        'Validate tut unter Mono nichts: eine in der Notizenbox getippte Notiz selbst in die Zeile schreiben
+        If RichTextBox2.Modified Then RichTextBox2.DataBindings("Text").WriteValue()
+        RichTextBox2.Modified = False
         Me.ÜberstundenBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_1DataSet)
+        'Beide Notizenfelder zeigen danach die gespeicherte Notiz (Mono frischt gebundene Felder sonst nicht auf)
+        Me.ÜberstundenBindingSource.CurrencyManager.Refresh()
     End Sub
 
     'Was Form2 in die Felder geschrieben hat in die aktuelle Zeile übernehmen und speichern
@@ -113,6 +126,213 @@ Partial Public Class Stunden
     Private Sub editnot()
         RichTextBox2.Focus()
         RichTextBox2.SelectionStart = RichTextBox2.TextLength
+    End Sub
+
+    '---------------------------------Suchen, Aktualisieren, Speichern, Löschen---------------------------------
+
+    'Suche nach Wochentag
+    Private Sub DatumToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatumToolStripButton1.Click
+        Dim wochentag As String = WochentagToolStripTextBox.Text
+        Me.ÜberstundenTableAdapter.datum(Me._MyDatabase_1DataSet.überstunden, wochentag)
+        summen(CInt(Me.ÜberstundenTableAdapter.allestunddatum(wochentag)), Me.ÜberstundenTableAdapter.stundDatum(wochentag).GetValueOrDefault, TextBox2, TextBox5, TextBox1)
+    End Sub
+
+    'Suche nach Datum (01.01.2008)
+    Private Sub Datum1ToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Datum1ToolStripButton.Click
+        Dim datum As Date = CDate(DatumToolStripTextBox.Text)
+        Me.ÜberstundenTableAdapter.Datum1(Me._MyDatabase_1DataSet.überstunden, datum)
+        summen(Me.ÜberstundenTableAdapter.allestundDatum1(datum).GetValueOrDefault, spaltensumme("Zahl1"), TextBox2, TextBox5, TextBox1)
+    End Sub
+
+    'Suche nach Kalenderwoche
+    Private Sub KwToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KwToolStripButton.Click
+        Dim kw As String = KWToolStripTextBox.Text
+        Me.ÜberstundenTableAdapter.Kw(Me._MyDatabase_1DataSet.überstunden, kw)
+        summen(CInt(Me.ÜberstundenTableAdapter.allestundKW(kw)), Me.ÜberstundenTableAdapter.stundKW(kw).GetValueOrDefault, TextBox2, TextBox5, TextBox1)
+    End Sub
+
+    'Suche nach einem Stück der Notizen
+    Private Sub NotizenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotizenToolStripButton.Click
+        Dim notiz As String = "%" & NotizenToolStripTextBox.Text & "%"
+        Me.ÜberstundenTableAdapter.Notizen(Me._MyDatabase_1DataSet.überstunden, notiz)
+        summen(Me.ÜberstundenTableAdapter.allestundNotizen(notiz).GetValueOrDefault, Me.ÜberstundenTableAdapter.stundNotizen(notiz).GetValueOrDefault, TextBox2, TextBox5, TextBox1)
+    End Sub
+
+    'Alle Tage mit Überstunden
+    Private Sub StundenabfragToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StundenabfragToolStripButton.Click
+        Me.ÜberstundenTableAdapter.stundenabfrag(Me._MyDatabase_1DataSet.überstunden)
+        summen(spaltensumme("Zahl3"), spaltensumme("Zahl1"), TextBox2, TextBox5, TextBox1)
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        allakt()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, SpeichernToolStripButton1.Click, ToolStripMenuItem1.Click
+        Tabspeichern()
+    End Sub
+
+    'Zelle löschen: die aktuelle Zeile
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        ÜberstundenBindingSource.RemoveCurrent()
+    End Sub
+
+    'markierte Zellen löschen: alle markierten Zeilen
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        For Each zeile As DataGridViewRow In ÜberstundenDataGridView.SelectedRows
+            CType(zeile.DataBoundItem, DataRowView).Delete()
+        Next
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    '---------------------------------Notizenbox, Notizendateien, Notizenfenster---------------------------------
+
+    'Notizenbox in die aktuelle Zeile übernehmen und speichern
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        RichTextBox2.DataBindings("Text").WriteValue()
+        Tabspeichern()
+    End Sub
+
+    Private Sub RückgToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RückgToolStripMenuItem.Click
+        RichTextBox2.Undo()
+    End Sub
+
+    Private Sub AuschneidenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AuschneidenToolStripMenuItem.Click
+        RichTextBox2.Cut()
+    End Sub
+
+    Private Sub ZwischenablageKopierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZwischenablageKopierenToolStripMenuItem.Click
+        RichTextBox2.Copy()
+    End Sub
+
+    Private Sub ZwischenablageEinfügenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZwischenablageEinfügenToolStripMenuItem.Click
+        RichTextBox2.Paste()
+    End Sub
+
+    Private Sub ZwischenablageMarkierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZwischenablageMarkierenToolStripMenuItem.Click
+        RichTextBox2.SelectAll()
+    End Sub
+
+    Private Sub LöschenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LöschenToolStripMenuItem.Click
+        RichTextBox2.SelectedText = ""
+    End Sub
+
+    'Textdatei als Notiz der aktuellen Zeile laden
+    Private Sub NotizenLadenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotizenLadenToolStripMenuItem.Click
+        OpenFileDialog1.Filter = "Textdateien (*.txt)|*.txt|Alle Dateien (*.*)|*.*"
+        OpenFileDialog1.FileName = ""
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            RichTextBox2.Text = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
+            RichTextBox2.DataBindings("Text").WriteValue()
+        End If
+    End Sub
+
+    'Notiz der aktuellen Zeile als Textdatei speichern
+    Private Sub NotizenSpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotizenSpeichernToolStripMenuItem.Click
+        SaveFileDialog1.Filter = "Textdateien (*.txt)|*.txt"
+        SaveFileDialog1.FileName = ""
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, RichTextBox2.Text, False)
+        End If
+    End Sub
+
+    Private Sub NotizenFensterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotizenFensterToolStripMenuItem.Click
+        notiz = New Notizen
+        notiz.oFrm1 = Me
+        notiz.hitt = ÜberstundenBindingSource.Position
+        einschalten(False)
+        notiz.Show()
+    End Sub
+
+    '---------------------------------Exportieren---------------------------------
+
+    Private Sub AlscsvSpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlscsvSpeichernToolStripMenuItem.Click
+        SaveFileDialog1.Filter = "CSV-Dateien (*.csv)|*.csv"
+        SaveFileDialog1.FileName = ""
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            DataGridView_ExportTXT(ÜberstundenDataGridView, SaveFileDialog1.FileName)
+        End If
+    End Sub
+
+    'Die sichtbaren Spalten des Grids als Tabelle in eine PDF-Datei
+    Private Sub AlspdfSpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlspdfSpeichernToolStripMenuItem.Click
+        SaveFileDialog1.Filter = "PDF-Dateien (*.pdf)|*.pdf"
+        SaveFileDialog1.FileName = ""
+        If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        Dim spalten = ÜberstundenDataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(spalte) spalte.Visible).ToList
+        Dim schrift As iTextSharp.text.Font = FontFactory.GetFont(FontFactory.HELVETICA, 8)
+        Dim tabelle As New PdfPTable(spalten.Count)
+        tabelle.WidthPercentage = 100
+        tabelle.HeaderRows = 1
+        For Each spalte In spalten
+            tabelle.AddCell(New Phrase(spalte.HeaderText, FontFactory.GetFont(FontFactory.HELVETICA_BOLD, 8)))
+        Next
+        For Each zeile As DataGridViewRow In ÜberstundenDataGridView.Rows
+            For Each spalte In spalten
+                tabelle.AddCell(New Phrase(CStr(zeile.Cells(spalte.Index).FormattedValue), schrift))
+            Next
+        Next
+        Using datei As New IO.FileStream(SaveFileDialog1.FileName, IO.FileMode.Create)
+            Dim dokument As New Document(PageSize.A4.Rotate(), 20, 20, 20, 20)
+            PdfWriter.GetInstance(dokument, datei)
+            dokument.Open()
+            dokument.Add(tabelle)
+            dokument.Close()
+        End Using
+    End Sub
+
+    '---------------------------------Optionen, Spalten, About---------------------------------
+
+    'Arbeitszeiten einstellen
+    Private Sub ZeitenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZeitenToolStripMenuItem.Click
+        einschalten(False)
+        Form3 = New Dialog1
+        Form3.oFrm1 = Me
+        Form3.Show()
+    End Sub
+
+    Private Sub FarbeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FarbeToolStripMenuItem1.Click
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            FarbLabel1.BackColor = ColorDialog1.Color
+        End If
+    End Sub
+
+    Private Sub AusblendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AusblendenToolStripMenuItem.Click
+        Opti = New Optionen
+        Opti.ShowDialog()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        about = New AboutBox1
+        about.ShowDialog()
+    End Sub
+
+    'Spalte ein- oder ausblenden; die Einträge stehen in der Reihenfolge der Spalten 1 bis 7
+    Private Sub MonatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonatToolStripMenuItem.Click, _
+            DatumToolStripMenuItem.Click, WochentagToolStripMenuItem.Click, ArbeitzeitToolStripMenuItem.Click, PauseToolStripMenuItem.Click, _
+            ÜberstundenToolStripMenuItem.Click, NotizenToolStripMenuItem1.Click
+        Dim spalte As DataGridViewColumn = spaltevon(sender)
+        spalte.Visible = Not spalte.Visible
+        spaltenanzeige(sender)
+    End Sub
+
+    Private Sub AusblendenToolStripMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AusblendenToolStripMenu.Click
+        For Each eintrag As ToolStripMenuItem In AusblendenToolStripMenu.DropDownItems
+            spaltenanzeige(eintrag)
+        Next
+    End Sub
+
+    Private Function spaltevon(ByVal eintrag As ToolStripMenuItem) As DataGridViewColumn
+        Return ÜberstundenDataGridView.Columns(AusblendenToolStripMenu.DropDownItems.IndexOf(eintrag) + 1)
+    End Function
+
+    'Haken und rote Flagge: Spalte ausgeblendet; grüne Flagge: Spalte angezeigt
+    Private Sub spaltenanzeige(ByVal eintrag As ToolStripMenuItem)
+        eintrag.Checked = Not spaltevon(eintrag).Visible
+        eintrag.Image = If(eintrag.Checked, My.Resources.flag_red, My.Resources.flag_green)
     End Sub
 
 End Class

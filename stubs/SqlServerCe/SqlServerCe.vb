@@ -378,6 +378,17 @@ Namespace System.Data.SqlServerCe
                 MyBase.DeleteCommand = value
             End Set
         End Property
+
+        ' After an INSERT the row takes the identity that the database gave it.
+        Protected Overrides Sub OnRowUpdated(value As RowUpdatedEventArgs)
+            Dim schlüssel As DataColumn() = value.Row.Table.PrimaryKey
+            If value.StatementType = StatementType.Insert AndAlso value.Status = UpdateStatus.Continue _
+                    AndAlso schlüssel.Length = 1 AndAlso schlüssel(0).AutoIncrement Then
+                Dim abfrage As New SqliteCommand("SELECT last_insert_rowid()", CType(value.Command, SqlCeCommand).Connection.Inner)
+                value.Row(schlüssel(0)) = abfrage.ExecuteScalar()
+            End If
+            MyBase.OnRowUpdated(value)
+        End Sub
     End Class
 
 End Namespace

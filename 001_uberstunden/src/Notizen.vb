@@ -25,6 +25,14 @@ Public Class Notizen
         End With
     End Sub
 
+    ''' <summary>
+    ''' Mono leaves ContainerControl.Validate empty. ValidateChildren does its work, so the notes
+    ''' box reaches its row before Tabelle speichern saves.
+    ''' </summary>
+    Private Shadows Function Validate() As Boolean
+        Return ValidateChildren()
+    End Function
+
     Private Sub Notizen_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         My.Settings.FormsizeNot = Me.Size
         My.Settings.FormPositionNot = Me.Location

@@ -9,6 +9,10 @@ Partial Public Class Stunden
     Private Sub setttings()
         oFrm1 = Me      'für DataGridView_ExportTXT im Module1
         MenuStrip1.Font = Me.Font       'sonst reicht das Menü unter Mono über die Monatsauswahl
+        'Mono gibt gebundenen Spalten keinen ValueType; DataGridView_ExportTXT richtet sich danach
+        For Each spalte As DataGridViewColumn In ÜberstundenDataGridView.Columns
+            If spalte.DataPropertyName <> "" Then spalte.ValueType = _MyDatabase_1DataSet.überstunden.Columns(spalte.DataPropertyName).DataType
+        Next
         If Not My.Settings.Formsize1.IsEmpty Then
             Me.StartPosition = FormStartPosition.Manual
             Me.Size = My.Settings.Formsize1
@@ -241,10 +245,10 @@ Partial Public Class Stunden
 
     Private Sub NotizenFensterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotizenFensterToolStripMenuItem.Click
         notiz = New Notizen
-        notiz.oFrm1 = Me
         notiz.hitt = ÜberstundenBindingSource.Position
         einschalten(False)
         notiz.Show()
+        notiz.oFrm1 = Me    'erst nach dem Laden, wie bei Dialog1
     End Sub
 
     '---------------------------------Exportieren---------------------------------

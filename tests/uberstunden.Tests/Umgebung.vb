@@ -59,25 +59,29 @@ Module Umgebung
         Return fenster.ÜberstundenBindingSource.List.Cast(Of DataRowView).Select(Function(zeile) CStr(zeile(name))).ToArray
     End Function
 
-    'Sobald ein modaler Dialog offen ist, wird antwort mit ihm aufgerufen
-    Friend Sub BeimDialog(ByVal antwort As Action(Of Form))
+    'Beantwortet die nächsten modalen Dialoge der Reihe nach, sobald sie offen sind
+    Friend Sub BeimDialog(ByVal ParamArray antworten() As Action(Of Form))
+        Dim erledigt As New List(Of Form)
         Dim uhr As New Timer With {.Interval = 50}
         AddHandler uhr.Tick, Sub()
-                                 Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
-                                 If dialog IsNot Nothing Then
-                                     uhr.Stop()
-                                     antwort(dialog)
-                                 End If
+                                 Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not erledigt.Contains(f))
+                                 If dialog Is Nothing Then Return
+                                 erledigt.Add(dialog)
+                                 If erledigt.Count = antworten.Length Then uhr.Stop()
+                                 antworten(erledigt.Count - 1)(dialog)
                              End Sub
         uhr.Start()
     End Sub
 
-    'Den Dateidialog mit diesem Dateinamen bestätigen (Felder des Mono-Dialogs)
-    Friend Sub DateiWählen(ByVal dialog As FileDialog, ByVal datei As String)
-        Dim feld = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
-        BeimDialog(Sub(f)
-                       CType(feld("fileNameComboBox"), ComboBox).Text = datei
-                       CType(feld("openSaveButton"), Button).PerformClick()
-                   End Sub)
-    End Sub
+    'Antwort für einen Dateidialog: diesen Dateinamen bestätigen (Felder des Mono-Dialogs)
+    Friend Function Datei(ByVal name As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim dialog As Object = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                   Dim feld = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+                   CType(feld("fileNameComboBox"), ComboBox).Text = name
+                   CType(feld("openSaveButton"), Button).PerformClick()
+               End Sub
+    End Function
+
+    Friend ReadOnly Abbrechen As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Cancel
 End Module

@@ -8,7 +8,15 @@ Partial Public Class Stunden
     'Größe und Position vom letzten Schließen wiederherstellen
     Private Sub setttings()
         oFrm1 = Me      'für DataGridView_ExportTXT im Module1
-        MenuStrip1.Font = Me.Font       'sonst reicht das Menü unter Mono über die Monatsauswahl
+        'Menü und Leisten in der Schrift des Fensters: Mono nimmt sonst 11 Punkt, das Menü verdeckt
+        'die Monatsauswahl und die Suchfelder rutschen aus ihren Leisten
+        For Each leiste As ToolStrip In {MenuStrip1, BindingNavigator1, DatumToolStrip1, NotizenToolStrip, Datum1ToolStrip, KwToolStrip, StundenabfragToolStrip}
+            leiste.Font = Me.Font
+        Next
+        'Mono misst leere Suchfelder in den Leisten mit der Breite 0
+        For Each feld As ToolStripTextBox In {WochentagToolStripTextBox, NotizenToolStripTextBox, DatumToolStripTextBox, KWToolStripTextBox}
+            feld.TextBox.MinimumSize = New Size(80, 0)
+        Next
         'Mono gibt gebundenen Spalten keinen ValueType; DataGridView_ExportTXT richtet sich danach
         For Each spalte As DataGridViewColumn In ÜberstundenDataGridView.Columns
             If spalte.DataPropertyName <> "" Then spalte.ValueType = _MyDatabase_1DataSet.überstunden.Columns(spalte.DataPropertyName).DataType

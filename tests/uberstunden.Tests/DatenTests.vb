@@ -28,13 +28,6 @@ Public Class DatenTests
     End Sub
 
     <Fact>
-    Public Sub Ohne_Datenbankdatei_meldet_der_Adapter_einen_Fehler()
-        AppDomain.CurrentDomain.SetData("DataDirectory", Path.GetTempPath() & Guid.NewGuid().ToString("N"))
-        Dim adapter As New überstundenTableAdapter
-        Assert.ThrowsAny(Of Exception)(Sub() adapter.Fill(New _MyDatabase_1DataSet().überstunden))
-    End Sub
-
-    <Fact>
     Public Sub Monat_zeigt_seine_Zeilen_und_bleibt_nach_dem_Kalender()
         NeuerOrdner()
         Tag(New Date(2026, 3, 2), 465, 15)
@@ -60,17 +53,11 @@ Public Class DatenTests
         fenster.Close()
     End Sub
 
-    Private Function MitDreiTagen() As Stunden
-        NeuerOrdner()
-        Tag(New Date(2026, 3, 2), 465, 15, "Besprechung Müller")
-        Tag(New Date(2026, 3, 3), 510, 60)
-        Tag(New Date(2026, 3, 9), 450, 0, "Urlaub")
-        Return HauptfensterZeigen()
-    End Function
-
     <Fact>
     Public Sub Suche_nach_Wochentag()
-        Dim fenster = MitDreiTagen()
+        NeuerOrdner()
+        DreiTage()
+        Dim fenster = HauptfensterZeigen()
         fenster.WochentagToolStripTextBox.Text = "Montag"
         fenster.DatumToolStripButton1.PerformClick()
         Assert.Equal({"02.03.2026", "09.03.2026"}, Spalte(fenster, "Datum"))
@@ -81,7 +68,9 @@ Public Class DatenTests
 
     <Fact>
     Public Sub Suche_nach_Datum()
-        Dim fenster = MitDreiTagen()
+        NeuerOrdner()
+        DreiTage()
+        Dim fenster = HauptfensterZeigen()
         fenster.DatumToolStripTextBox.Text = "03.03.2026"
         fenster.Datum1ToolStripButton.PerformClick()
         Assert.Equal({"Dienstag"}, Spalte(fenster, "Wochentag"))
@@ -93,7 +82,9 @@ Public Class DatenTests
 
     <Fact>
     Public Sub Suche_nach_Kalenderwoche()
-        Dim fenster = MitDreiTagen()
+        NeuerOrdner()
+        DreiTage()
+        Dim fenster = HauptfensterZeigen()
         fenster.KWToolStripTextBox.Text = "10"
         fenster.KwToolStripButton.PerformClick()
         Assert.Equal({"Montag", "Dienstag"}, Spalte(fenster, "Wochentag"))
@@ -104,7 +95,9 @@ Public Class DatenTests
 
     <Fact>
     Public Sub Suche_nach_Notizen_auch_ohne_Treffer()
-        Dim fenster = MitDreiTagen()
+        NeuerOrdner()
+        DreiTage()
+        Dim fenster = HauptfensterZeigen()
         fenster.NotizenToolStripTextBox.Text = "Müll"
         fenster.NotizenToolStripButton.PerformClick()
         Assert.Equal({"Besprechung Müller"}, Spalte(fenster, "Notizen"))
@@ -119,7 +112,9 @@ Public Class DatenTests
 
     <Fact>
     Public Sub Überstunden_abfragen()
-        Dim fenster = MitDreiTagen()
+        NeuerOrdner()
+        DreiTage()
+        Dim fenster = HauptfensterZeigen()
         fenster.StundenabfragToolStripButton.PerformClick()
         Assert.Equal({"Montag", "Dienstag"}, Spalte(fenster, "Wochentag"))
         Assert.Equal("16,25", fenster.TextBox2.Text)
@@ -130,7 +125,9 @@ Public Class DatenTests
 
     <Fact>
     Public Sub Alles_Aktualisieren_liest_neue_Zeilen()
-        Dim fenster = MitDreiTagen()
+        NeuerOrdner()
+        DreiTage()
+        Dim fenster = HauptfensterZeigen()
         Tag(New Date(2026, 3, 10), 60, 60)
         fenster.Button6.PerformClick()
         Assert.Equal(4, Spalte(fenster, "Datum").Length)

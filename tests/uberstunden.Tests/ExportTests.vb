@@ -3,17 +3,11 @@ Imports uberstunden
 'J19 CSV, J20 PDF
 Public Class ExportTests
 
-    Private Function MitDreiTagen(ByVal ordner As String) As Stunden
-        Tag(New Date(2026, 3, 2), 465, 15, "Müller")
-        Tag(New Date(2026, 3, 3), 510, 60)
-        Tag(New Date(2026, 3, 9), 450, 0)
-        Return HauptfensterZeigen()
-    End Function
-
     <Fact>
     Public Sub Csv_enthält_Kopfzeile_und_alle_Zeilen()
         Dim ordner = NeuerOrdner()
-        Dim fenster = MitDreiTagen(ordner)
+        DreiTage()
+        Dim fenster = HauptfensterZeigen()
         Dim pfad = Path.Combine(ordner, "tage.csv")
         BeimDialog(Abbrechen)
         fenster.AlscsvSpeichernToolStripMenuItem.PerformClick()
@@ -22,7 +16,7 @@ Public Class ExportTests
         fenster.AlscsvSpeichernToolStripMenuItem.PerformClick()
         Dim zeilen = File.ReadAllLines(pfad)
         Assert.Equal({"Kw,Monat,Datum,Wochentag,Arbeitzeit,Pause,Überstunden,Notizen",
-                      "10,März,02.03.2026,Montag,ist 08:00  bis 16:00  /soll 08:00  bis 16:00,ist 30  /soll  30 minuten,0  Stunden  15  minuten ,Müller",
+                      "10,März,02.03.2026,Montag,ist 08:00  bis 16:00  /soll 08:00  bis 16:00,ist 30  /soll  30 minuten,0  Stunden  15  minuten ,Besprechung Müller",
                       "10,März,03.03.2026,Dienstag,ist 08:00  bis 16:00  /soll 08:00  bis 16:00,ist 30  /soll  30 minuten,0  Stunden  60  minuten , ",
                       "11,März,09.03.2026,Montag,ist 08:00  bis 16:00  /soll 08:00  bis 16:00,ist 30  /soll  30 minuten,0  Stunden  0  minuten , "}, zeilen)
         fenster.Close()
@@ -31,7 +25,8 @@ Public Class ExportTests
     <Fact>
     Public Sub Pdf_enthält_die_Tabelle_der_Tage()
         Dim ordner = NeuerOrdner()
-        Dim fenster = MitDreiTagen(ordner)
+        DreiTage()
+        Dim fenster = HauptfensterZeigen()
         Dim pfad = Path.Combine(ordner, "tage.pdf")
         fenster.DatumToolStripMenuItem.PerformClick()
         BeimDialog(Datei(pfad))

@@ -18,6 +18,8 @@ Public Class StartTests
         Assert.Contains(Format(Now, "D"), fenster.label6.Text)
         Assert.Contains("Die Größe ist : 8 KB", fenster.ToolStripStatusLabel2.Text)
         Assert.Same(fenster.ComboBox1, fenster.PictureBox1.Parent)
+        Assert.True(fenster.MenuStrip1.Right < fenster.ComboBox1.Left + fenster.ComboBox1.Width \ 2)
+        Assert.True(fenster.KWToolStripTextBox.Width >= 80)
         Assert.True(fenster.Enabled)
         fenster.Close()
     End Sub

@@ -35,6 +35,13 @@ Module Umgebung
         adapter.Insert(CStr(kw), Format(datum, "MMMM"), datum, Format(datum, "dddd"), "0  Stunden  " & über & "  minuten ", notiz, arbeitzeit, über, ist, pause, Nothing)
     End Sub
 
+    'Drei Tage im März, einer mit Notiz
+    Friend Sub DreiTage()
+        Tag(New Date(2026, 3, 2), 465, 15, "Besprechung Müller")
+        Tag(New Date(2026, 3, 3), 510, 60)
+        Tag(New Date(2026, 3, 9), 450, 0)
+    End Sub
+
     'Hauptfenster wie beim Programmstart zeigen
     Friend Function HauptfensterZeigen() As Stunden
         Dim fenster As New Stunden

@@ -100,12 +100,9 @@ Partial Public Class Stunden
 
     'Was Form2 in die Felder geschrieben hat in die aktuelle Zeile übernehmen und speichern
     Friend Sub formTabspeichern()
-        Dim felder() As Control = {KwTextBox, MonatTextBox, DatumTextBox, WochentagTextBox, ÜberstundenTextBox, ArbeitzeitTextBox, _
-                                   NotizenTextBox, Zahl4TextBox, Zahl1Label1, Zahl3Label2, Label17}
-        Dim texte() As String = felder.Select(Function(feld) feld.Text).ToArray()
-        For i As Integer = 0 To felder.Length - 1
-            felder(i).Text = texte(i)
-            felder(i).DataBindings("Text").WriteValue()
+        For Each feld As Control In {KwTextBox, MonatTextBox, DatumTextBox, WochentagTextBox, ÜberstundenTextBox, ArbeitzeitTextBox, _
+                                     NotizenTextBox, Zahl4TextBox, Zahl1Label1, Zahl3Label2, Label17}
+            feld.DataBindings("Text").WriteValue()
         Next
         Tabspeichern()
     End Sub

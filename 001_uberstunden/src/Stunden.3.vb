@@ -77,12 +77,12 @@ Partial Public Class Stunden
         End If
     End Sub
 
-    'Nach dem Kalender wieder den Monat nummer anzeigen
+    'Nach dem Kalender wieder den Monat nummer anzeigen (bei 0 lädt Form2 danach selbst mit allakt)
     Friend Sub calreturn(ByVal nummer As Integer)
-        If ComboBox1.SelectedIndex = nummer Then
-            ComboBox1_SelectedIndexChanged(ComboBox1, EventArgs.Empty)
-        Else
+        If ComboBox1.SelectedIndex <> nummer Then
             ComboBox1.SelectedIndex = nummer
+        ElseIf nummer > 0 Then
+            ComboBox1_SelectedIndexChanged(ComboBox1, EventArgs.Empty)
         End If
     End Sub
 
@@ -229,11 +229,16 @@ Partial Public Class Stunden
         RichTextBox2.SelectedText = ""
     End Sub
 
+    'Dateidialog mit diesem Filter und leerem Namen zeigen; True, wenn eine Datei gewählt wurde
+    Private Function dateiGewählt(ByVal dialog As FileDialog, ByVal filter As String) As Boolean
+        dialog.Filter = filter
+        dialog.FileName = ""
+        Return dialog.ShowDialog() = Windows.Forms.DialogResult.OK
+    End Function
+
     'Textdatei als Notiz der aktuellen Zeile laden
     Private Sub NotizenLadenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotizenLadenToolStripMenuItem.Click
-        OpenFileDialog1.Filter = "Textdateien (*.txt)|*.txt|Alle Dateien (*.*)|*.*"
-        OpenFileDialog1.FileName = ""
-        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If dateiGewählt(OpenFileDialog1, "Textdateien (*.txt)|*.txt|Alle Dateien (*.*)|*.*") Then
             RichTextBox2.Text = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
             RichTextBox2.DataBindings("Text").WriteValue()
         End If
@@ -241,9 +246,7 @@ Partial Public Class Stunden
 
     'Notiz der aktuellen Zeile als Textdatei speichern
     Private Sub NotizenSpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotizenSpeichernToolStripMenuItem.Click
-        SaveFileDialog1.Filter = "Textdateien (*.txt)|*.txt"
-        SaveFileDialog1.FileName = ""
-        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If dateiGewählt(SaveFileDialog1, "Textdateien (*.txt)|*.txt") Then
             My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, RichTextBox2.Text, False)
         End If
     End Sub
@@ -259,25 +262,22 @@ Partial Public Class Stunden
     '---------------------------------Exportieren---------------------------------
 
     Private Sub AlscsvSpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlscsvSpeichernToolStripMenuItem.Click
-        SaveFileDialog1.Filter = "CSV-Dateien (*.csv)|*.csv"
-        SaveFileDialog1.FileName = ""
-        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If dateiGewählt(SaveFileDialog1, "CSV-Dateien (*.csv)|*.csv") Then
             DataGridView_ExportTXT(ÜberstundenDataGridView, SaveFileDialog1.FileName)
         End If
     End Sub
 
     'Die sichtbaren Spalten des Grids als Tabelle in eine PDF-Datei
     Private Sub AlspdfSpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlspdfSpeichernToolStripMenuItem.Click
-        SaveFileDialog1.Filter = "PDF-Dateien (*.pdf)|*.pdf"
-        SaveFileDialog1.FileName = ""
-        If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If Not dateiGewählt(SaveFileDialog1, "PDF-Dateien (*.pdf)|*.pdf") Then Exit Sub
         Dim spalten = ÜberstundenDataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(spalte) spalte.Visible).ToList
         Dim schrift As iTextSharp.text.Font = FontFactory.GetFont(FontFactory.HELVETICA, 8)
+        Dim fett As iTextSharp.text.Font = FontFactory.GetFont(FontFactory.HELVETICA_BOLD, 8)
         Dim tabelle As New PdfPTable(spalten.Count)
         tabelle.WidthPercentage = 100
         tabelle.HeaderRows = 1
         For Each spalte In spalten
-            tabelle.AddCell(New Phrase(spalte.HeaderText, FontFactory.GetFont(FontFactory.HELVETICA_BOLD, 8)))
+            tabelle.AddCell(New Phrase(spalte.HeaderText, fett))
         Next
         For Each zeile As DataGridViewRow In ÜberstundenDataGridView.Rows
             For Each spalte In spalten

@@ -28,9 +28,18 @@ Partial Public Class Stunden
         End If
     End Sub
 
-    'Hauptfenster sperren, solange ein Dialog offen ist
+    'Hauptfenster sperren, solange ein Dialog offen ist. Mono gibt ein Fenster, das in seinem Load gesperrt wird,
+    'nie wieder für Maus und Tasten frei; darum gilt eine Sperre aus dem Load erst, wenn das Fenster gezeigt ist
+    Dim gezeigt, gesperrt As Boolean
+
     Friend Sub einschalten(ByVal ein As Boolean)
-        Me.Enabled = ein
+        gesperrt = Not ein
+        If gezeigt Then Me.Enabled = ein
+    End Sub
+
+    Private Sub Stunden_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        gezeigt = True
+        einschalten(Not gesperrt)
     End Sub
 
     '---------------------------------Tabelle und Summen---------------------------------

@@ -28,12 +28,21 @@ Public Class StartTests
     Public Sub Erster_Start_öffnet_die_Arbeitszeiten_und_sperrt_das_Hauptfenster()
         NeuerOrdner()
         uberstunden.My.MySettings.Default.mofr = ""
-        Dim fenster = HauptfensterZeigen()
-        Assert.False(fenster.Enabled)
-        Assert.True(fenster.Form3.Visible)
-        fenster.Form3.Cancel_Button.PerformClick()
-        Assert.True(fenster.Enabled)
-        fenster.Close()
+        Dim fenster As New Stunden
+        Dim gesperrt, dialog, eingaben As Boolean
+        AddHandler fenster.Shown, Sub() fenster.BeginInvoke(New MethodInvoker(
+            Sub()
+                gesperrt = Not fenster.Enabled
+                dialog = fenster.Form3.Visible
+                fenster.Form3.Cancel_Button.PerformClick()
+                eingaben = fenster.Enabled AndAlso NimmtEingaben(fenster)
+                fenster.Close()
+            End Sub))
+        'in der Nachrichtenschleife wie beim Programmstart
+        Application.Run(fenster)
+        Assert.True(gesperrt)
+        Assert.True(dialog)
+        Assert.True(eingaben)
     End Sub
 
     <Fact>

@@ -50,6 +50,12 @@ Module Umgebung
         Return fenster
     End Function
 
+    'Ob das X-Fenster Maus und Tasten annimmt (Mono führt das in seiner Klasse Hwnd)
+    Friend Function NimmtEingaben(ByVal fenster As Form) As Boolean
+        Dim hwnd As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Hwnd")
+        Return hwnd.GetProperty("Enabled").GetValue(hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {fenster.Handle}))
+    End Function
+
     'Die Zeilen der Datenbankdatei selbst, sortiert nach Datum
     Friend Function Gespeichert(ByVal ordner As String) As DataTable
         Dim tabelle As New DataTable

@@ -132,7 +132,9 @@ Partial Public Class Stunden
         End If
     End Sub
 
-    Private Sub ÜberstundenDataGridView_CellContentDoubleClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ÜberstundenDataGridView.CellContentDoubleClick
+    'Mono meldet für Textzellen kein CellContentDoubleClick, nur CellDoubleClick; .NET meldet beide,
+    'darum öffnet CellDoubleClick allein den Kalender einmal je Doppelklick
+    Private Sub ÜberstundenDataGridView_CellContentDoubleClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ÜberstundenDataGridView.CellDoubleClick
         öffneform2()
     End Sub
 

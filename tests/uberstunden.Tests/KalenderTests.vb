@@ -27,8 +27,10 @@ Public Class KalenderTests
         Dim fenster = HauptfensterZeigen()
         fenster.ÜberstundenBindingSource.Position = 1
         fenster.ComboBox1.SelectedIndex = 3
-        fenster.ÜberstundenBindingSource.Position = 1
-        Dim kalender = KalenderÖffnen(fenster)
+        'Doppelklick auf das Datum der zweiten Zeile, wie Mono ihn meldet
+        fenster.ÜberstundenDataGridView.CurrentCell = fenster.ÜberstundenDataGridView(2, 1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fenster.ÜberstundenDataGridView, {New DataGridViewCellEventArgs(2, 1)})
+        Dim kalender = fenster.oFrm2
         Assert.Equal(New Date(2026, 3, 9), kalender.EMonthCalendar.SelectionStart)
         Assert.Equal(3, kalender.combonummer)
         Assert.Equal({New Date(2026, 3, 2), New Date(2026, 3, 9)}, kalender.EMonthCalendar.BoldedDates.OrderBy(Function(d) d))

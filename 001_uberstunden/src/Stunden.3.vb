@@ -195,10 +195,20 @@ Partial Public Class Stunden
         ÜberstundenBindingSource.RemoveCurrent()
     End Sub
 
-    'markierte Zellen löschen: alle markierten Zeilen
+    'Mono markiert beim Rechtsklick nur noch die Zeile unter dem Zeiger, bevor das Kontextmenü aufgeht: darum hier
+    'die Zeilen aller markierten Zellen merken (ganze Zeilen, oder einzelne Zellen, seit das Notizenfenster offen war)
+    Dim markiert As New List(Of DataRow)
+
+    Private Sub ÜberstundenDataGridView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ÜberstundenDataGridView.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Right Then
+            markiert = ÜberstundenDataGridView.SelectedCells.Cast(Of DataGridViewCell).Select(Function(zelle) CType(zelle.OwningRow.DataBoundItem, DataRowView).Row).Distinct.ToList
+        End If
+    End Sub
+
+    'markierte Zellen löschen: alle Zeilen mit markierten Zellen
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        For Each zeile As DataGridViewRow In ÜberstundenDataGridView.SelectedRows
-            CType(zeile.DataBoundItem, DataRowView).Delete()
+        For Each zeile As DataRow In markiert
+            zeile.Delete()
         Next
     End Sub
 

@@ -149,23 +149,48 @@ Public Class DatenTests
         fenster.Close()
     End Sub
 
+    'Rechtsklick auf eine Zelle, wie das Grid ihn bekommt
+    Private Sub Rechtsklick(ByVal grid As DataGridView, ByVal spalte As Integer, ByVal zeile As Integer)
+        Dim zelle = grid.GetCellDisplayRectangle(spalte, zeile, False)
+        Dim maus As New MouseEventArgs(MouseButtons.Right, 1, zelle.X + 5, zelle.Y + 5, 0)
+        For Each ereignis In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(ereignis, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {maus})
+        Next
+    End Sub
+
     <Fact>
     Public Sub Löschen_der_aktuellen_und_der_markierten_Zeilen()
         Dim ordner = NeuerOrdner()
-        Tag(New Date(2026, 3, 2), 465, 15)
-        Tag(New Date(2026, 3, 3), 510, 60)
-        Tag(New Date(2026, 3, 9), 450, 0)
+        For Each monatstag In {2, 3, 4, 5, 9}
+            Tag(New Date(2026, 3, monatstag), 450, 0)
+        Next
         Dim fenster = HauptfensterZeigen()
+        Dim grid = fenster.ÜberstundenDataGridView
         fenster.ÜberstundenBindingSource.Position = 0
         fenster.ToolStripMenuItem2.PerformClick()
-        Assert.Equal({"Dienstag", "Montag"}, Spalte(fenster, "Wochentag"))
-        fenster.ÜberstundenDataGridView.ClearSelection()
-        fenster.ÜberstundenDataGridView.Rows(1).Selected = True
+        Assert.Equal({"03.03.2026", "04.03.2026", "05.03.2026", "09.03.2026"}, Spalte(fenster, "Datum"))
+        'ganze Zeilen markiert, Rechtsklick auf eine davon
+        grid.ClearSelection()
+        grid.Rows(0).Selected = True
+        grid.Rows(1).Selected = True
+        Rechtsklick(grid, 2, 1)
         fenster.ToolStripMenuItem3.PerformClick()
-        Assert.Equal({"Dienstag"}, Spalte(fenster, "Wochentag"))
-        Assert.Equal(3, Gespeichert(ordner).Rows.Count)
+        Assert.Equal({"05.03.2026", "09.03.2026"}, Spalte(fenster, "Datum"))
+        Assert.Equal(5, Gespeichert(ordner).Rows.Count)
         fenster.ToolStripMenuItem1.PerformClick()
-        Assert.Equal(New Date(2026, 3, 3), Gespeichert(ordner).Rows.Cast(Of DataRow).Single()("Datum"))
+        Assert.Equal(2, Gespeichert(ordner).Rows.Count)
+        'nach dem Notizenfenster sind einzelne Zellen markiert
+        fenster.NotizenFensterToolStripMenuItem.PerformClick()
+        fenster.notiz.ÜberstundenBindingSource.MoveNext()
+        fenster.notiz.Close()
+        Assert.Equal(DataGridViewSelectionMode.CellSelect, grid.SelectionMode)
+        grid.ClearSelection()
+        grid(2, 0).Selected = True
+        grid(3, 1).Selected = True
+        Rechtsklick(grid, 2, 0)
+        fenster.ToolStripMenuItem3.PerformClick()
+        fenster.ToolStripMenuItem1.PerformClick()
+        Assert.Equal(0, Gespeichert(ordner).Rows.Count)
         fenster.Close()
     End Sub
 End Class

@@ -154,7 +154,7 @@ Public Class DatenTests
         Dim zelle = grid.GetCellDisplayRectangle(spalte, zeile, False)
         Dim maus As New MouseEventArgs(MouseButtons.Right, 1, zelle.X + 5, zelle.Y + 5, 0)
         For Each ereignis In {"OnMouseDown", "OnMouseUp"}
-            GetType(DataGridView).GetMethod(ereignis, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {maus})
+            GridMeldet(grid, ereignis, maus)
         Next
     End Sub
 

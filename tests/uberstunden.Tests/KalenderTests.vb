@@ -29,7 +29,7 @@ Public Class KalenderTests
         fenster.ComboBox1.SelectedIndex = 3
         'Doppelklick auf das Datum der zweiten Zeile, wie Mono ihn meldet
         fenster.ÜberstundenDataGridView.CurrentCell = fenster.ÜberstundenDataGridView(2, 1)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fenster.ÜberstundenDataGridView, {New DataGridViewCellEventArgs(2, 1)})
+        GridMeldet(fenster.ÜberstundenDataGridView, "OnCellDoubleClick", New DataGridViewCellEventArgs(2, 1))
         Dim kalender = fenster.oFrm2
         Assert.Equal(New Date(2026, 3, 9), kalender.EMonthCalendar.SelectionStart)
         Assert.Equal(3, kalender.combonummer)

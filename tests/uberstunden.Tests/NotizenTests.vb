@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports uberstunden
 
 'J16 Notizenbox, J17 Notizendateien, J18 Notizenfenster
@@ -12,7 +11,7 @@ Public Class NotizenTests
         Dim fenster = HauptfensterZeigen()
         Dim grid = fenster.ÜberstundenDataGridView
         grid.CurrentCell = grid(7, 1)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(7, 1)})
+        GridMeldet(grid, "OnCellClick", New DataGridViewCellEventArgs(7, 1))
         Assert.Same(fenster.RichTextBox2, fenster.ActiveControl)
         Assert.Equal(3, fenster.RichTextBox2.SelectionStart)
         fenster.RichTextBox2.SelectedText = " Arzt"

@@ -50,6 +50,11 @@ Module Umgebung
         Return fenster
     End Function
 
+    'Eine geschützte On…-Methode des Grids aufrufen, wie das Grid selbst es bei Maus und Tasten tut
+    Friend Sub GridMeldet(ByVal grid As DataGridView, ByVal methode As String, ByVal daten As EventArgs)
+        GetType(DataGridView).GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {daten})
+    End Sub
+
     'Ob das X-Fenster Maus und Tasten annimmt (Mono führt das in seiner Klasse Hwnd)
     Friend Function NimmtEingaben(ByVal fenster As Form) As Boolean
         Dim hwnd As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Hwnd")

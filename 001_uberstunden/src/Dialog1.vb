@@ -41,9 +41,10 @@ Public Class Dialog1
 
         'My.Settings für alle Daten des Dialogs
         With My.Settings
-            .Stdlohn = MaskedTextBox1.Text
-            ' NumericUpDown2 limits the bonus to 0–500.
-            .üStdlohn = NumericUpDown2.Text
+            'nur die Ziffern der Maske als Cent, wie ResetControlValues sie zurückschreibt; leer gibt 0
+            .Stdlohn = Val(MaskedTextBox1.MaskedTextProvider.ToString(False, False))
+            ' NumericUpDown2 limits the bonus to 0–500; an emptied field gives 0.
+            .üStdlohn = Val(NumericUpDown2.Text)
             ' Pickers 1–5, 16 and 19 hold the start times from Monday to Sunday, 11–15, 17 and 20
             ' the breaks, and 6–10, 18 and 21 the end times. Each Text uses the "HH:mm" format,
             ' for example "07:30".

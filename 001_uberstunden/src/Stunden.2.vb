@@ -12,9 +12,8 @@ Partial Public Class Stunden
     Private Sub Stunden_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         setttings()
 
-        ' The relative path resolves against the process's current directory, not necessarily the
-        ' folder of the executable.
-        Dim Datenbank = My.Computer.FileSystem.GetFileInfo(".\MyDatabase.sdf")
+        'dieselbe Datei wie |DataDirectory| in meineBank: der DataDirectory-Ordner, sonst der Programmordner
+        Dim Datenbank = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.CombinePath(If(AppDomain.CurrentDomain.GetData("DataDirectory"), AppDomain.CurrentDomain.BaseDirectory), "MyDatabase.sdf"))
         bank = Datenbank.FullName
         ' Length is in bytes and VB's / divides as floating point, so 1536 bytes show as 1.5 KB.
         ToolStripStatusLabel2.Text = "Die Datenbank vom: " & Datenbank.CreationTime & " wurde zuletzt gespeichert am: " & Datenbank.LastWriteTime & "     Die Größe ist : " & (Datenbank.Length * 1) / 1024 & " KB"

@@ -10,9 +10,12 @@ Public Class MenueTests
         fenster.ZeitenToolStripMenuItem.PerformClick()
         Assert.False(fenster.Enabled)
         fenster.Form3.DateTimePicker1.Value = New Date(2008, 11, 24, 7, 15, 0)
+        fenster.Form3.MaskedTextBox1.Text = ""
+        fenster.Form3.NumericUpDown2.Text = ""
         fenster.Form3.OK_Button.PerformClick()
         Assert.True(fenster.Enabled)
         Assert.Equal("07:15", uberstunden.My.MySettings.Default.mofr)
+        Assert.Equal({0, 0}, {uberstunden.My.MySettings.Default.Stdlohn, uberstunden.My.MySettings.Default.üStdlohn})
         fenster.ZeitenToolStripMenuItem.PerformClick()
         fenster.Form3.DateTimePicker1.Value = New Date(2008, 11, 24, 9, 0, 0)
         fenster.Form3.Cancel_Button.PerformClick()

@@ -6,6 +6,7 @@ Public Class StartTests
     <Fact>
     Public Sub Start_zeigt_die_gespeicherten_Tage_sortiert_mit_Summen()
         NeuerOrdner()
+        Environment.CurrentDirectory = Path.GetTempPath()   'gestartet aus einem anderen Ordner
         Tag(New Date(2026, 3, 10), 480, 30)
         Tag(New Date(2026, 3, 2), 465, 15)
         Dim fenster = HauptfensterZeigen()

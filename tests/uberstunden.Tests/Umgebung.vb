@@ -11,7 +11,6 @@ Module Umgebung
         Directory.CreateDirectory(ordner)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MyDatabase.sdf"), Path.Combine(ordner, "MyDatabase.sdf"))
         AppDomain.CurrentDomain.SetData("DataDirectory", ordner)
-        Environment.CurrentDirectory = ordner
         Arbeitszeiten()
         Return ordner
     End Function

@@ -252,9 +252,9 @@ Public Class Form2
         Dim z As Integer
         Dim qAnfang As String
         Dim qEnde As String
-        ' DateDiff by hour counts hour boundaries crossed, while the minutes come from the full
-        ' difference. For 08:00 to 16:30, x = 8, y = 510 and z = 30. An end before the start gives
-        ' negative values.
+        ' DateDiff by hour counts whole hours of the difference (08:30 to 16:15 gives 7), the
+        ' minutes the full difference. For 08:00 to 16:30, x = 8, y = 510 and z = 30. An end before
+        ' the start gives negative values.
         x = DateDiff(DateInterval.Hour, datum2, datum1, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
         y = DateDiff(DateInterval.Minute, datum2, datum1, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
         z = y Mod 60

@@ -20,10 +20,10 @@ Module Module1
     End Sub
 
     Function DataGridView_ExportTXT(ByVal DataGridView1 As DataGridView, ByVal Filename As String) As Boolean
-        Return DataGridView_ExportTXT(oFrm1.ÜberstundenDataGridView, Filename, ",", False)
+        Return DataGridView_ExportTXT(DataGridView1, Filename, ",", False)
     End Function
     Function DataGridView_ExportTXT(ByVal DataGridView1 As DataGridView, ByVal Filename As String, ByVal FieldSep As String) As Boolean
-        Return DataGridView_ExportTXT(oFrm1.ÜberstundenDataGridView, Filename, FieldSep, False)
+        Return DataGridView_ExportTXT(DataGridView1, Filename, FieldSep, False)
     End Function
     Function DataGridView_ExportTXT(ByVal DataGridView1 As DataGridView, ByVal Filename As String, ByVal FieldSep As String, ByVal QuoteText As Boolean) As Boolean
         DataGridView_ExportTXT = False
@@ -59,7 +59,7 @@ Module Module1
                             If .Columns(ColIndex - 1).ValueType Is GetType(String) OrElse .Columns(ColIndex - 1).
                                     ValueType Is GetType(Date) Then
                                 If QuoteText Then
-                                    CellValue = " "c & .Rows(I - 1).Cells(ColIndex - 1).Value & " "c
+                                    CellValue = """"c & .Rows(I - 1).Cells(ColIndex - 1).Value & """"c
                                 Else
                                     CellValue = .Rows(I - 1).Cells(ColIndex - 1).Value
                                 End If

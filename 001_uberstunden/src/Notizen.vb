@@ -96,6 +96,7 @@ Public Class Notizen
                     MsgBox("Abbruch")
                 End If
             Catch ex As Exception
+                FileClose(1)
                 MessageBox.Show(ex.Message)
             End Try
         End With

@@ -86,17 +86,13 @@ Partial Public Class Stunden
         Me.Dispose()
     End Sub
 
-    ''' <summary>
-    ''' The Datum item is wired to MouseHover, not MouseEnter, so its text appears only after the
-    ''' hover delay.
-    ''' </summary>
     Private Sub MenuItem_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
             KalenderToolStripMenuItem.MouseEnter, ExitToolStripMenuItem.MouseEnter, OptionenToolStripMenuItem.MouseEnter, _
             SpeichernToolStripMenuItem.MouseEnter, NotizenLadenToolStripMenuItem.MouseEnter, NotizenSpeichernToolStripMenuItem.MouseEnter, _
             ToolStripMenuItem4.MouseEnter, DateiToolStripMenuItem.MouseEnter, AlspdfSpeichernToolStripMenuItem.MouseEnter, _
             ZeitenToolStripMenuItem.MouseEnter, FarbeToolStripMenuItem1.MouseEnter, AlscsvSpeichernToolStripMenuItem.MouseEnter, _
             AboutToolStripMenuItem.MouseEnter, NotizenFensterToolStripMenuItem.MouseEnter, AusblendenToolStripMenuItem.MouseEnter, _
-            AusblendenToolStripMenu.MouseEnter, MonatToolStripMenuItem.MouseEnter, DatumToolStripMenuItem.MouseHover, _
+            AusblendenToolStripMenu.MouseEnter, MonatToolStripMenuItem.MouseEnter, DatumToolStripMenuItem.MouseEnter, _
             WochentagToolStripMenuItem.MouseEnter, ArbeitzeitToolStripMenuItem.MouseEnter, PauseToolStripMenuItem.MouseEnter, _
             ÜberstundenToolStripMenuItem.MouseEnter, NotizenToolStripMenuItem1.MouseEnter
 

@@ -7,7 +7,6 @@ Partial Public Class Stunden
 
     'Größe und Position vom letzten Schließen wiederherstellen
     Private Sub setttings()
-        oFrm1 = Me      'für DataGridView_ExportTXT im Module1
         'Menü und Leisten in der Schrift des Fensters: Mono nimmt sonst 11 Punkt, das Menü verdeckt
         'die Monatsauswahl und die Suchfelder rutschen aus ihren Leisten
         For Each leiste As ToolStrip In {MenuStrip1, BindingNavigator1, DatumToolStrip1, NotizenToolStrip, Datum1ToolStrip, KwToolStrip, StundenabfragToolStrip}

@@ -579,9 +579,8 @@ Public Class Form2
             Me.Button1.Enabled = False
             OK_Button.Enabled = True
             If IsNothing(oFrm1) = False Then
-                Dim timedoc1 As String = oFrm1.ÜberstundenBindingSource.Current("arbeitzeit")
                 Dim notiz As String
-                Call gsmstunden(timedoc1)
+                Call gsmstunden(oFrm1.ÜberstundenBindingSource.Current("arbeitzeit"))
                 Dim hours As String = oFrm1.ÜberstundenBindingSource.Current("Überstunden")
                 notiz = oFrm1.ÜberstundenBindingSource.Current("Notizen")
 
@@ -616,8 +615,7 @@ Public Class Form2
             DateTimePicker3.Value = New Date(2008, 11, 24, houre, minn, 0)
             Call stunde(foundvor)
             DateTimePicker1.Value = New Date(2008, 11, 24, houre, minn, 0)          
-            Dim timedoc23 As String = oFrm1.ÜberstundenBindingSource.Current("zahl4")
-            Call gsmstunden(timedoc23)
+            Call gsmstunden(oFrm1.ÜberstundenBindingSource.Current("zahl4"))
             textz1 = foundvor.Replace("ist", "")
             textz2 = foundnach.Replace("soll", "")
             textz2 = (textz2.Replace("minuten", ""))

@@ -131,7 +131,6 @@ Module Module1
     Function HolOsterdatum(ByRef Jahr As Short) As Date
         Dim A As Short, B As Short, C As Short, D As Short, E As Short
         Dim Tag As Short, Mon As Short
-        Dim Ostersonntag As Date
 
         A = Jahr Mod 19
         B = Jahr Mod 4
@@ -155,8 +154,7 @@ Module Module1
         ElseIf Tag = 25 And Mon = 4 And D = 28 And E = 6 And A > 10 Then
             Tag = 18
         End If
-        Ostersonntag = DateSerial(Jahr, Mon, Tag)
-        Return Ostersonntag
+        Return DateSerial(Jahr, Mon, Tag)
     End Function
 
 End Module

@@ -103,8 +103,7 @@ Public Class Notizen
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim txt As String = Me.ExtendedRichTextBox1.Text
-        oFrm1.NotizenTextBox.Text = txt
+        oFrm1.NotizenTextBox.Text = Me.ExtendedRichTextBox1.Text
         ' Validate pushes the notes box into its row first, because that binding only updates on
         ' validation. EndEdit commits the row, so UpdateAll sees the change.
         Me.Validate()
@@ -149,11 +148,8 @@ Public Class Notizen
     End Sub
 
     Private Sub ExtendedRichTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExtendedRichTextBox1.TextChanged
-        Dim max As Long = 999
-        Dim s As Long = ExtendedRichTextBox1.Text.Length
-        ' 999 matches the box's MaxLength; 120 characters typed leaves 879.
-        s = max - s
-        Label1.Text = "Noch " & s & "  freie Zeichen"
+        ' The box's MaxLength is 999; 120 characters typed leaves 879.
+        Label1.Text = "Noch " & ExtendedRichTextBox1.MaxLength - ExtendedRichTextBox1.Text.Length & "  freie Zeichen"
 
     End Sub
 

@@ -16,7 +16,7 @@ Partial Public Class Stunden
         Dim Datenbank = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.CombinePath(If(AppDomain.CurrentDomain.GetData("DataDirectory"), AppDomain.CurrentDomain.BaseDirectory), "MyDatabase.sdf"))
         bank = Datenbank.FullName
         ' Length is in bytes and VB's / divides as floating point, so 1536 bytes show as 1.5 KB.
-        ToolStripStatusLabel2.Text = "Die Datenbank vom: " & Datenbank.CreationTime & " wurde zuletzt gespeichert am: " & Datenbank.LastWriteTime & "     Die Größe ist : " & (Datenbank.Length * 1) / 1024 & " KB"
+        ToolStripStatusLabel2.Text = "Die Datenbank vom: " & Datenbank.CreationTime & " wurde zuletzt gespeichert am: " & Datenbank.LastWriteTime & "     Die Größe ist : " & Datenbank.Length / 1024 & " KB"
 
         combobild.ComboBox_AddPicture(Me, ComboBox1, PictureBox1)
         ' "Alle Monate" takes index 0, so each month's index equals its number, e.g. März is index
@@ -37,11 +37,11 @@ Partial Public Class Stunden
             .Add("Dezember")
         End With
         ComboBox1.SelectedIndex = 0
-        Dim pause As String = ""
-        ' pause starts empty, so the label shows no pause text if testen leaves it unset.
-        testen(pause, zeit1)
+        Dim kalenderwoche As String = ""
+        ' kalenderwoche starts empty, so the label shows no week text if testen leaves it unset.
+        testen(kalenderwoche, zeit1)
 
-        label6.Text = "Heute    " & pause & "     " & zeit1
+        label6.Text = "Heute    " & kalenderwoche & "     " & zeit1
 
         ÜberstundenDataGridView.Sort(ÜberstundenDataGridView.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
 
@@ -96,11 +96,8 @@ Partial Public Class Stunden
             WochentagToolStripMenuItem.MouseEnter, ArbeitzeitToolStripMenuItem.MouseEnter, PauseToolStripMenuItem.MouseEnter, _
             ÜberstundenToolStripMenuItem.MouseEnter, NotizenToolStripMenuItem1.MouseEnter
 
-        Dim copy As System.Windows.Forms.ToolStripMenuItem
         ' Every event source in the Handles list must be a ToolStripMenuItem, or this cast throws.
-        copy = CType(sender, System.Windows.Forms.ToolStripMenuItem)
-
-        SelectedItem.Text = (copy.Text)
+        SelectedItem.Text = CType(sender, System.Windows.Forms.ToolStripMenuItem).Text
 
     End Sub
 
@@ -129,7 +126,7 @@ Partial Public Class Stunden
 
     'Mono meldet für Textzellen kein CellContentDoubleClick, nur CellDoubleClick; .NET meldet beide,
     'darum öffnet CellDoubleClick allein den Kalender einmal je Doppelklick
-    Private Sub ÜberstundenDataGridView_CellContentDoubleClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ÜberstundenDataGridView.CellDoubleClick
+    Private Sub ÜberstundenDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ÜberstundenDataGridView.CellDoubleClick
         öffneform2()
     End Sub
 

@@ -1,7 +1,7 @@
 Imports uberstunden
 Imports uberstunden._MyDatabase_1DataSetTableAdapters
 
-'Der TableAdapter über den Ersatz für SQL Server Compact, J10 Monate, J11 Suchen, J12 Aktualisieren, J14 Speichern, J15 Löschen
+'Der TableAdapter über den Ersatz für SQL Server Compact, Monate, Suchen, Aktualisieren, Speichern, Löschen
 Public Class DatenTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports uberstunden
 
-'J19 CSV, J20 PDF
+'Export als CSV und PDF
 Public Class ExportTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports uberstunden
 
-'J4 Kalender öffnen, J5 ein Tag, J6 mehrere Tage, J7 Tag ändern, J8 Feiertage, J9 heute
+'Kalender öffnen, ein Tag, mehrere Tage, Tag ändern, Feiertage, heute
 Public Class KalenderTests
 
     Private Function KalenderÖffnen(ByVal fenster As Stunden) As Form2

@@ -1,6 +1,6 @@
 Imports uberstunden
 
-'J3 Arbeitszeiten, J21 Spalten, J22 Farbe, J23 Einstellen, J24 About
+'Arbeitszeiten, Spalten, Farbe, Einstellen, About
 Public Class MenueTests
 
     <Fact>

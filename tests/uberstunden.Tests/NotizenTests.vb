@@ -1,6 +1,6 @@
 Imports uberstunden
 
-'J16 Notizenbox, J17 Notizendateien, J18 Notizenfenster
+'Notizenbox, Notizendateien, Notizenfenster
 Public Class NotizenTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports uberstunden
 
-'J1 Start, J2 erster Start, J25 Beenden
+'Start, erster Start, Beenden
 Public Class StartTests
 
     <Fact>
